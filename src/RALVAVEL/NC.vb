@@ -812,6 +812,7 @@ Public Class NC
                     O_BootPhaseEnquiry(PhaseCN, ErrClass, ErrNum)
                 Catch e As Exception
                     ErrMsg = "(800) Open NC not connected !!!" & Environment.NewLine & e.Message
+                    Return False
                 End Try
                 ' Only SYSTEM_UP_PHASE (4) counts as connected. Any other phase leaves
                 ' b_nc_connected False.
