@@ -68,6 +68,12 @@ Public Class OPENcontrolService
         Next
     End Sub
 
+    ''' <summary>At most count characters of text; Nothing gives "".</summary>
+    Private Shared Function FirstChars(text As String, count As Integer) As String
+        text = If(text, "")
+        Return text.Substring(0, Math.Min(text.Length, Math.Max(count, 0)))
+    End Function
+
     ''' <summary>Sets the result fields of a reply: retval 1, or 0 with the invalid value error.</summary>
     Private Shared Function Answer(Of R)(reply As R, valid As Boolean) As R
         Dim result As Object = reply
@@ -121,18 +127,14 @@ Public Class OPENcontrolService
         Dim r As ReadVarText = request.ReadVarText
         Dim reply As ReadVarTextR = Answer(New ReadVarTextR, r.Index >= 0)
         If r.Index >= 0 Then
-            Dim text As String = If(Read(Texts, r.Code, r.Process, r.Index, 1)(0), "")
-            reply.Text = text.Substring(0, Math.Min(text.Length, Math.Max(r.Size, 0)))
+            reply.Text = FirstChars(Read(Texts, r.Code, r.Process, r.Index, 1)(0), r.Size)
         End If
         Return New ReadVarTextResponse With {.ReadVarTextR = reply}
     End Function
 
     Public Function WriteVarText(request As WriteVarTextRequest) As WriteVarTextResponse Implements IOPENcontrolService.WriteVarText
         Dim r As WriteVarText = request.WriteVarText
-        If r.Index >= 0 Then
-            Dim text As String = If(r.Text, "")
-            Texts(Key(r.Code, r.Process, r.Index)) = text.Substring(0, Math.Min(text.Length, Math.Max(r.Len, 0)))
-        End If
+        If r.Index >= 0 Then Texts(Key(r.Code, r.Process, r.Index)) = FirstChars(r.Text, r.Len)
         Return New WriteVarTextResponse With {.WriteVarTextR = Answer(New WriteVarTextR, r.Index >= 0)}
     End Function
 
