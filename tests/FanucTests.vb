@@ -88,6 +88,8 @@ Public Class FanucTests
         Assert.Equal({"", "<O7002>", "G0 X0 Y0", "M99"}, lines)
         Assert.True(nc.CopyFileToNc(Program("O7001"), "O7002"))
         Assert.Equal(lines, IO.File.ReadAllLines(stored))
+        Assert.False(nc.CopyFileToNc(Program("O7001"), ""))
+        Assert.StartsWith("131 - EW_DATA", nc.ErrMsg)
     End Sub
 
     <Fact>

@@ -196,6 +196,7 @@ Public Class NC
                     ErrMsg = ""
 
                 Else
+                    Format_error_string("M_fanuc", "Connect", n_ret_code)
                     b_nc_connected = False
                 End If
             End With
@@ -415,31 +416,33 @@ Public Class NC
             szNewFile = szNewFile & "Temp.txt"
             n_handle_inp = FreeFile()
             FileOpen(n_handle_inp, szFileName, OpenMode.Input)
+            Try
+                n_handle_out = FreeFile()
+                FileOpen(n_handle_out, szNewFile, OpenMode.Output)
+                PrintLine(n_handle_out, "<" + NomeSend + ">")
+                While Not EOF(n_handle_inp)
+                    szRiga = LineInput(n_handle_inp)
+                    ' Order matters: a line with "%" or "<" is dropped even if it also contains M30.
+                    If InStr(szRiga, "%") > 0 Then
 
-            n_handle_out = FreeFile()
-            FileOpen(n_handle_out, szNewFile, OpenMode.Output)
-            PrintLine(n_handle_out, "<" + NomeSend + ">")
-            While Not EOF(n_handle_inp)
-                szRiga = LineInput(n_handle_inp)
-                ' Order matters: a line with "%" or "<" is dropped even if it also contains M30.
-                If InStr(szRiga, "%") > 0 Then
+                    ElseIf InStr(szRiga, "<") > 0 Then
 
-                ElseIf InStr(szRiga, "<") > 0 Then
+                    ElseIf Mid(szRiga, 1, 1) = "O" Then
 
-                ElseIf Mid(szRiga, 1, 1) = "O" Then
-
-                Else
-                    ' The whole line is replaced, so any other words on an M30 line, such as a
-                    ' sequence number, are not sent.
-                    If InStr(szRiga, "M30") > 0 Then
-                        PrintLine(n_handle_out, "M99")
                     Else
-                        PrintLine(n_handle_out, szRiga)
+                        ' The whole line is replaced, so any other words on an M30 line, such as a
+                        ' sequence number, are not sent.
+                        If InStr(szRiga, "M30") > 0 Then
+                            PrintLine(n_handle_out, "M99")
+                        Else
+                            PrintLine(n_handle_out, szRiga)
+                        End If
                     End If
-                End If
-            End While
-            FileClose(n_handle_inp)
-            FileClose(n_handle_out)
+                End While
+            Finally
+                FileClose(n_handle_inp)
+                FileClose(n_handle_out)
+            End Try
 
             Return szNewFile
         End Function
@@ -662,6 +665,10 @@ Public Class NC
                     Loop
                     ' End of transmission for NC programs
                     n_ret_code = Focas1.cnc_dwnend4(h_Session)
+                    If n_ret_code <> Focas1.EW_OK Then
+                        ErrMsg = "131 - " + Fanuc_error_codes(n_ret_code) + "in F_send_prg - Problem ending trasmission"
+                        Return False
+                    End If
                 Else
                     ErrMsg = "127 - " + Fanuc_error_codes(n_ret_code) + "in F_send_prg - Problem starting  trasmission"
                     Return False
@@ -806,12 +813,14 @@ Public Class NC
 
         Public Overrides Function Connect(sz_config As String) As Boolean
             b_nc_connected = False
+            If OsaiServer IsNot Nothing Then OsaiServer.Abort()
             OsaiServer = New OPENcontrolPortTypeClient("OPENcontrol", "http://" & sz_config & ":8080")
             If OsaiServer.State = CommunicationState.Created Then
                 Try
                     O_BootPhaseEnquiry(PhaseCN, ErrClass, ErrNum)
                 Catch e As Exception
                     ErrMsg = "(800) Open NC not connected !!!" & Environment.NewLine & e.Message
+                    OsaiServer.Abort()
                     Return False
                 End Try
                 ' Only SYSTEM_UP_PHASE (4) counts as connected. Any other phase leaves
@@ -1239,17 +1248,21 @@ Public Class NC
 
             getfile.PathName = sz_NC_file
             Dim sz_file_contents As String = ""
-            ' The whole file is decoded as UTF-8 and sent as one string.
-            sz_file_contents = My.Computer.FileSystem.ReadAllText(sz_PC_file, System.Text.Encoding.UTF8)  ' read the file
+            Try
+                ' The whole file is decoded as UTF-8 and sent as one string.
+                sz_file_contents = My.Computer.FileSystem.ReadAllText(sz_PC_file, System.Text.Encoding.UTF8)  ' read the file
 
-            getfile.Data = sz_file_contents
-            ' Size is the character count after decoding. It equals the file's byte count only
-            ' when the file holds no multi-byte characters.
-            getfile.Size = sz_file_contents.Length
+                getfile.Data = sz_file_contents
+                ' Size is the character count after decoding. It equals the file's byte count only
+                ' when the file holds no multi-byte characters.
+                getfile.Size = sz_file_contents.Length
 
-            ' There is no Try here, so a missing file or a failing service call raises an
-            ' exception to the caller instead of setting ErrMsg.
-            getfile_ret = OsaiServer.PutFile(getfile)
+                getfile_ret = OsaiServer.PutFile(getfile)
+            Catch e As Exception
+                ErrMsg = "(823) Error on copying file " + sz_PC_file + " to " + sz_NC_file +
+                    Environment.NewLine + e.Message
+                Return False
+            End Try
             'Verifico retval e mostro gli errori se ve ne sono
             If getfile_ret.retval > 0 Then
 
