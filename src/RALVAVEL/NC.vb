@@ -350,10 +350,10 @@ Public Class NC
                 ErrMsg = " 299 - Error file not found : " + sz_PC_program_name
                 Return False
             Else
-                ' The direct send goes through XXXCopyFileToNC into sz_Default_Path_NC, with the
+                ' The direct send goes through DirectCopyFileToNC into sz_Default_Path_NC, with the
                 ' header rewrite of InserisciNome.
                 If b_drip_feed = False Then
-                    retb = XXXCopyFileToNC(sz_Default_Path_NC, sz_PC_program_name, sz_NC_dest)
+                    retb = DirectCopyFileToNC(sz_Default_Path_NC, sz_PC_program_name, sz_NC_dest)
                     Return retb
                 Else
                     ' do drip feed of the part program : erase the file on CNC, copy file  in memory
@@ -376,7 +376,7 @@ Public Class NC
 
             End If
         End Function
-        Private Function XXXCopyFileToNC(szDirCn As String, szFileToSend As String, szNameOnNc As String) As Boolean
+        Private Function DirectCopyFileToNC(szDirCn As String, szFileToSend As String, szNameOnNc As String) As Boolean
             ' Example: "CNC_MEM\PATH1" and "O1234" give "CNC_MEM\PATH1\O1234", which is turned to
             ' forward slashes before the delete.
             Dim szNamePrg As String = szDirCn & "\" & szNameOnNc
@@ -1058,12 +1058,12 @@ Public Class NC
 
                 ReadPLCWordR = OsaiServer.ReadVarWord(ReadPLCWord)
                 If ReadPLCWordR.retval > 0 Then
-                    Dim todo As Short
-                    todo = UShortToShort(ReadPLCWordR.Value(0))
+                    Dim n_word As Short
+                    n_word = UShortToShort(ReadPLCWordR.Value(0))
                     ' 2 ^ nbit selects the bit. Example: word 5 (binary 101) with nbit 2 tests 4
                     ' and gives True, while nbit 1 gives False. Bit 15 also works for negative
                     ' words, because the Short is sign-extended before the And.
-                    If (todo And (2 ^ nbit)) Then
+                    If (n_word And (2 ^ nbit)) Then
                         b_ret_Value = True
                     Else
                         b_ret_Value = False
@@ -1241,35 +1241,35 @@ Public Class NC
         End Function
 
         Public Overrides Function CopyFileToNc(sz_PC_file As String, sz_NC_file As String) As Boolean
-            Dim getfile As PutFile
-            Dim getfile_ret As PutFileR
-            getfile = New PutFile
-            getfile_ret = New PutFileR
+            Dim put_file As PutFile
+            Dim put_file_ret As PutFileR
+            put_file = New PutFile
+            put_file_ret = New PutFileR
 
-            getfile.PathName = sz_NC_file
+            put_file.PathName = sz_NC_file
             Dim sz_file_contents As String = ""
             Try
                 ' The whole file is decoded as UTF-8 and sent as one string.
                 sz_file_contents = My.Computer.FileSystem.ReadAllText(sz_PC_file, System.Text.Encoding.UTF8)  ' read the file
 
-                getfile.Data = sz_file_contents
+                put_file.Data = sz_file_contents
                 ' Size is the character count after decoding. It equals the file's byte count only
                 ' when the file holds no multi-byte characters.
-                getfile.Size = sz_file_contents.Length
+                put_file.Size = sz_file_contents.Length
 
-                getfile_ret = OsaiServer.PutFile(getfile)
+                put_file_ret = OsaiServer.PutFile(put_file)
             Catch e As Exception
                 ErrMsg = "(823) Error on copying file " + sz_PC_file + " to " + sz_NC_file +
                     Environment.NewLine + e.Message
                 Return False
             End Try
             'Verifico retval e mostro gli errori se ve ne sono
-            If getfile_ret.retval > 0 Then
+            If put_file_ret.retval > 0 Then
 
 
             Else
-                ErrClass = getfile_ret.ErrClass
-                ErrNum = getfile_ret.ErrNum
+                ErrClass = put_file_ret.ErrClass
+                ErrNum = put_file_ret.ErrNum
                 ErrMsg = "(820) Error on copying file " + sz_PC_file + " to " + sz_NC_file +
                 Environment.NewLine + What_happened()
                 Return False
@@ -1284,15 +1284,15 @@ Public Class NC
         ''' arguments.
         ''' </summary>
         Private Function O_BootPhaseEnquiry(ByRef Phase As Integer, ByRef nErrClass As UShort, ByRef nErrNum As UShort) As Integer
-            Dim InsertFunction As BootPhaseEnquiry
-            Dim InsertFunctionR As BootPhaseEnquiryR
-            InsertFunction = New BootPhaseEnquiry
+            Dim BootEnquiry As BootPhaseEnquiry
+            Dim BootEnquiryR As BootPhaseEnquiryR
+            BootEnquiry = New BootPhaseEnquiry
 
-            InsertFunctionR = OsaiServer.BootPhaseEnquiry(InsertFunction)
-            nErrClass = InsertFunctionR.ErrClass
-            nErrNum = InsertFunctionR.ErrNum
-            Phase = InsertFunctionR.Phase
-            Return InsertFunctionR.retval
+            BootEnquiryR = OsaiServer.BootPhaseEnquiry(BootEnquiry)
+            nErrClass = BootEnquiryR.ErrClass
+            nErrNum = BootEnquiryR.ErrNum
+            Phase = BootEnquiryR.Phase
+            Return BootEnquiryR.retval
 
         End Function
 
