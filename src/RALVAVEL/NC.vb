@@ -166,9 +166,9 @@ Public Class NC
             cnc_info.Port = n_sz_tcp_port
             b_nc_connected = False
             With cnc_info
-                ' -6 is EW_UNEXP in Fanuc_error_codes. It stays the result if the library call
-                ' throws, so the connection is then reported as failed.
-                n_ret_code = -6
+                ' EW_UNEXP stays the result if the library call throws, so the connection is then
+                ' reported as failed.
+                n_ret_code = Focas1.EW_UNEXP
                 Try
                     If .ConnectionType = CNC_Connection_Type.HSSB Then
                         n_ret_code = Focas1.cnc_allclibhndl2(.Node_number, .Handle)
@@ -187,7 +187,7 @@ Public Class NC
 
                 Catch e As Exception
                     Format_error_string("M_fanuc", "Connect", n_ret_code)
-                    n_ret_code = -6
+                    n_ret_code = Focas1.EW_UNEXP
                 End Try
 
                 If n_ret_code = OK Then
@@ -484,7 +484,7 @@ Public Class NC
                     Return "EW_RESET : reset or stop occured error (-2)"
                 Case Focas1.EW_BUSY 'cnc busy
                     Return "EW_BUSY : busy error (-1)"
-                Case 0
+                Case Focas1.EW_OK
                     Return "no problem"
                 Case Focas1.EW_FUNC 'execute command prepare error
                     Return "EW_FUNC : command prepare error OR pmc not exist (1)"
@@ -639,11 +639,10 @@ Public Class NC
                         ' After a successful call the loop drops the first ncount characters and
                         ' offers what is left. It ends when nothing remains.
                         n_ret_code = Focas1.cnc_download4(h_Session, ncount, App_Buf)
-                        ' Code 10 is EW_BUFFER in Fanuc_error_codes. It is cleared and the same
-                        ' buffer is offered again on the next pass, with no wait and no retry
-                        ' limit.
-                        If n_ret_code = 10 Then
-                            n_ret_code = 0
+                        ' EW_BUFFER is cleared and the same buffer is offered again on the next
+                        ' pass, with no wait and no retry limit.
+                        If n_ret_code = Focas1.EW_BUFFER Then
+                            n_ret_code = Focas1.EW_OK
                         Else
                             If n_ret_code = Focas1.EW_OK Then
                                 App_Buf = Mid(App_Buf, ncount + 1)
@@ -1307,51 +1306,51 @@ Public Class NC
             ' 4".
             ret = "Class: " + Str(ErrClass) + "  Number: 0x" + Hex(ErrNum)
             Select Case ErrClass
-                Case 1
+                Case COM_error_class
                     ret = ret + Environment.NewLine + Environment.NewLine + "COM error (class 1)"
-                Case 3
+                Case SERVER_error_class
                     ret = ret + Environment.NewLine + Environment.NewLine + "SERVER error (class 2)"
-                Case 4
+                Case CNC_Error_class
                     Select Case ErrNum
-                        Case 1
+                        Case CL4_Syntax_error
                             ret = "Syntax error" + Environment.NewLine + Environment.NewLine + "( Class 4 err 1 )"
-                        Case 8
+                        Case CL4_Format_error
                             ret = "Format error" + Environment.NewLine + Environment.NewLine + "( Class 4 err 8 )"
-                        Case 9
+                        Case CL4_Undefined_symbol
                             ret = "Undefined symbol" + Environment.NewLine + Environment.NewLine + "( Class 4 err 9 )"
-                        Case 53
+                        Case CL4_Duplicated_label
                             ret = "Duplicated label" + Environment.NewLine + Environment.NewLine + "( Class 4 err 53 )"
-                        Case 55
+                        Case CL4_Label_too_long
                             ret = "Label too long" + Environment.NewLine + Environment.NewLine + "( Class 4 err 55 )"
-                        Case 56
+                        Case CL4_Sub_Table_overflow
                             ret = "Subroutine Table overflow" + Environment.NewLine + Environment.NewLine + "( Class 4 err 56 )"
-                        Case 57
+                        Case CL4_Label_Table_overflow
                             ret = "Label Table overflow" + Environment.NewLine + Environment.NewLine + "( Class 4 err 57 )"
-                        Case 65
+                        Case CL4_Part_program_handling_error
                             ret = "Part_program_handling_error" + Environment.NewLine + Environment.NewLine + "( Class 4 err 65 )"
-                        Case 66
+                        Case CL4_Part_program_not_found
                             ret = "Part_program_not_found" + Environment.NewLine + Environment.NewLine + "( Class 4 err 66 )"
                     End Select
-                Case 5
-                Case 6
-                Case 9
+                Case FILESYS_error_class
+                Case FILESYS_ERR_error_class
+                Case CNDEXLINK_DLL_class
 
-                Case 10
+                Case CNDEX_INTERFACE_class
                     Select Case ErrNum
-                        Case &H1
+                        Case ERR_SERVER_ALREADY_CREATED
                             ret = "CNDEX server already created ( Class 10 err 1 )"
 
-                        Case 2
+                        Case ERR_CREATING_SERVER_OBJECT
                             ret = "Error creating CNDEX server ( Class 10 err 2 )"
-                        Case 3
+                        Case ERR_SERVER_NOT_CREATED
                             ret = "CNDEX server never created or already released ( Class 10 err 3 )"
-                        Case 4
+                        Case ERR_INVALID_PARAMETER
                             ret = "Invalid value for one or more parameters ( Class 10 err 4 )"
-                        Case 5
+                        Case ERR_OPTION_NOT_ENABLED
                             ret = Environment.NewLine + "The 'A06 CndexLink communication' option is not enabled on connected CNC ( Class 10 err 5 )"
 
                     End Select
-                Case &H17
+                Case CNCEclass
                     ret = ret & " - ( 0x17 CNC error class ) - "
             End Select
 
