@@ -453,8 +453,6 @@ Public Class NC
         ''' </summary>
         Private Function Fanuc_error_codes(ncod As Integer) As String
 
-            Dim ret As Integer
-
             Select Case ncod
                 Case Focas1.EW_PROTOCOL
                     Return "EW_PROTOCOL : protocol error (-17)"
@@ -499,7 +497,7 @@ Public Class NC
                     ' at reporting time, using the handle from the last Connect or Disconnect.
                     Dim detail_error As New Focas1.ODBERR
                     detail_error.err_dtno = ncod
-                    ret = Focas1.cnc_getdtailerr(h_last_cnc_info_handle, detail_error)
+                    Focas1.cnc_getdtailerr(h_last_cnc_info_handle, detail_error)
                     Select Case detail_error.err_no
                         Case 1
                             Return "EW_DATA 5-1: Illegal character in NC program"
@@ -561,10 +559,10 @@ Public Class NC
                 ' which is 12.346. Digits past the third (or fourth) decimal are rounded away, and
                 ' the assignment to Long rounds a tie to the nearest even value.
                 nValue = value * 10000
-                ndx = 4.0
+                ndx = 4
             Else
                 nValue = value * 1000.0
-                ndx = 3.0
+                ndx = 3
             End If
             n_ret_code = Focas1.cnc_wrmacro(h_Session, nVar, CUSTOM_MACRO_SIZE, nValue, ndx)
             If (n_ret_code <> Focas1.EW_OK) Then
@@ -596,7 +594,7 @@ Public Class NC
                     ' The controller returns a scaled integer and a decimal count, and the value
                     ' is mcr_val divided by 10 to the power dec_val. Example: mcr_val 12345 with
                     ' dec_val 3 gives 12.345, and with dec_val 0 gives 12345.0.
-                    dValue = macro_record.mcr_val * (10 ^ -CShort(macro_record.dec_val))
+                    dValue = macro_record.mcr_val * (10 ^ -macro_record.dec_val)
                 End If
             End If
             Return True
@@ -606,7 +604,6 @@ Public Class NC
             Dim n_handle As Integer
             Dim Buf_ptr As String
             Dim ncount As Long
-            Dim nposition As Long
             Dim App_Buf As String
             Dim nend As Boolean = False
             ' apre il file da trasmettere
@@ -630,9 +627,6 @@ Public Class NC
                     ' Len counts characters. This is the amount offered to the first cnc_download4
                     ' call.
                     ncount = Len(App_Buf)
-                    Dim nSize_file As Long
-                    nSize_file = ncount
-                    nposition = 0
 
                     FileClose(n_handle)
                     Do While ncount > 0 And Not nend
@@ -646,7 +640,6 @@ Public Class NC
                         Else
                             If n_ret_code = Focas1.EW_OK Then
                                 App_Buf = Mid(App_Buf, ncount + 1)
-                                nposition = nposition + ncount
                                 ncount = Len(App_Buf)
 
                             Else
@@ -1368,7 +1361,7 @@ Public Class NC
             Dim nIndex = 16
 
             If (sValue < 0) Then
-                uValue = CDbl(sValue)
+                uValue = sValue
                 uValue = uValue + 2 ^ nIndex
                 ShortToUShort = CUShort(uValue)
             Else
@@ -1383,7 +1376,7 @@ Public Class NC
 
             ' if the pow value 15 of 2 (stands for 1 in the first long bit) is not in the value do nothing
             If (usValue > 2 ^ (nIndex - 1) - 1) Then
-                nValue = CDbl(usValue)
+                nValue = usValue
                 nValue = nValue - 2 ^ nIndex
                 UShortToShort = CShort(nValue)
             Else
