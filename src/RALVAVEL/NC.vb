@@ -177,7 +177,7 @@ Public Class NC
                         Try
                             n_ret_code = Focas1.cnc_allclibhndl3(.IPAddress, .Port, .Timeout, .Handle)
                         Catch e As Exception
-                            Format_error_string("M_fanuc", "Connect 2 ", n_ret_code)
+                            ' n_ret_code keeps EW_UNEXP, which the failure branch below reports.
                         End Try
                     End If
                     ' The handle is kept twice: h_Session for the data and program calls, and
@@ -186,7 +186,6 @@ Public Class NC
                     h_Session = .Handle
 
                 Catch e As Exception
-                    Format_error_string("M_fanuc", "Connect", n_ret_code)
                     n_ret_code = Focas1.EW_UNEXP
                 End Try
 
